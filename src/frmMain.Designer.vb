@@ -107,7 +107,7 @@ Partial Class frmMain
         Me.YoteiBox.Controls.Add(Me.Label1)
         Me.YoteiBox.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.YoteiBox.ForeColor = System.Drawing.Color.Black
-        Me.YoteiBox.Location = New System.Drawing.Point(336, 324)
+        Me.YoteiBox.Location = New System.Drawing.Point(300, 24)
         Me.YoteiBox.Name = "YoteiBox"
         Me.YoteiBox.Size = New System.Drawing.Size(232, 260)
         Me.YoteiBox.TabIndex = 3
@@ -131,6 +131,7 @@ Partial Class frmMain
         Me.boxYotei3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.boxYotei3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.boxYotei3.FormattingEnabled = True
+        Me.boxYotei3.Items.AddRange(New Object() {"街頭演説", "選挙カー"})
         Me.boxYotei3.Location = New System.Drawing.Point(48, 184)
         Me.boxYotei3.Name = "boxYotei3"
         Me.boxYotei3.Size = New System.Drawing.Size(168, 27)
@@ -141,6 +142,7 @@ Partial Class frmMain
         Me.boxYotei2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.boxYotei2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.boxYotei2.FormattingEnabled = True
+        Me.boxYotei2.Items.AddRange(New Object() {"街頭演説", "選挙カー"})
         Me.boxYotei2.Location = New System.Drawing.Point(44, 108)
         Me.boxYotei2.Name = "boxYotei2"
         Me.boxYotei2.Size = New System.Drawing.Size(168, 27)
@@ -151,6 +153,7 @@ Partial Class frmMain
         Me.boxYotei1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.boxYotei1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.boxYotei1.FormattingEnabled = True
+        Me.boxYotei1.Items.AddRange(New Object() {"街頭演説", "選挙カー"})
         Me.boxYotei1.Location = New System.Drawing.Point(44, 32)
         Me.boxYotei1.Name = "boxYotei1"
         Me.boxYotei1.Size = New System.Drawing.Size(168, 27)
@@ -221,7 +224,7 @@ Partial Class frmMain
         Me.TargetBox.Controls.Add(Me.Button2)
         Me.TargetBox.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TargetBox.ForeColor = System.Drawing.Color.Black
-        Me.TargetBox.Location = New System.Drawing.Point(24, 320)
+        Me.TargetBox.Location = New System.Drawing.Point(320, 60)
         Me.TargetBox.Name = "TargetBox"
         Me.TargetBox.Size = New System.Drawing.Size(184, 164)
         Me.TargetBox.TabIndex = 3
@@ -295,7 +298,7 @@ Partial Class frmMain
         Me.SeisakuBox.Controls.Add(Me.Button3)
         Me.SeisakuBox.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.SeisakuBox.ForeColor = System.Drawing.Color.Black
-        Me.SeisakuBox.Location = New System.Drawing.Point(44, 92)
+        Me.SeisakuBox.Location = New System.Drawing.Point(320, 60)
         Me.SeisakuBox.Name = "SeisakuBox"
         Me.SeisakuBox.Size = New System.Drawing.Size(184, 164)
         Me.SeisakuBox.TabIndex = 3
@@ -362,10 +365,10 @@ Partial Class frmMain
         'lblCountDown
         '
         Me.lblCountDown.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.lblCountDown.Font = New System.Drawing.Font("MS UI Gothic", 42.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblCountDown.Location = New System.Drawing.Point(-20, 264)
+        Me.lblCountDown.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblCountDown.Location = New System.Drawing.Point(8, 64)
         Me.lblCountDown.Name = "lblCountDown"
-        Me.lblCountDown.Size = New System.Drawing.Size(80, 20)
+        Me.lblCountDown.Size = New System.Drawing.Size(240, 24)
         Me.lblCountDown.TabIndex = 4
         Me.lblCountDown.Text = "投票日まであと14日"
         Me.lblCountDown.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -400,7 +403,7 @@ Partial Class frmMain
         Me.boxSenkyoKatsudou.Controls.Add(Me.lblInfo)
         Me.boxSenkyoKatsudou.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.boxSenkyoKatsudou.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.boxSenkyoKatsudou.Location = New System.Drawing.Point(208, 92)
+        Me.boxSenkyoKatsudou.Location = New System.Drawing.Point(12, 92)
         Me.boxSenkyoKatsudou.Name = "boxSenkyoKatsudou"
         Me.boxSenkyoKatsudou.Size = New System.Drawing.Size(232, 196)
         Me.boxSenkyoKatsudou.TabIndex = 7
