@@ -38,7 +38,9 @@ Public Class frmKaihyou
             lbl(i).Text = "0票/" & TouhyouSousuu(i) * 100 & "票"
         Next i
 
-        ' Showing and pumping messages here paints the form before the blocking count loop.
+        ' Showing and pumping messages here paints the form before the blocking count loop. It is
+        ' hidden first, as Mono maps no window for a Show inside the form's own Load.
+        Me.Visible = False
         Me.Show()                   '表示ウィンドウの初期設定処理
         System.Windows.Forms.Application.DoEvents()
 
