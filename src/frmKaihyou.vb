@@ -89,7 +89,7 @@ Public Class frmKaihyou
         ' ShowDialog blocks, so the main window is updated only after the banner closes.
         frmBigMoji.ShowDialog()
         frmMain.boxSenkyoKatsudou.Text = "開票速報"
-        frmMain.lblInfo.Text = buffer & ""
+        frmMain.lblInfo.Text = buffer
         Me.Close()
 
 End Sub
