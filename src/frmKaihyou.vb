@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Windows.Forms
 
 Public Class frmKaihyou
     Inherits System.Windows.Forms.Form
